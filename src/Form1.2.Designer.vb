@@ -1,0 +1,72 @@
+Namespace Football_Game
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ListControle As ComboBox
+    Friend WithEvents ButtonValid As Button
+    Friend WithEvents ListCentre As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents ListCoupFranc As ComboBox
+    Friend WithEvents ListDribble As ComboBox
+    Friend WithEvents ListFinition As ComboBox
+    Friend WithEvents ListTête As ComboBox
+    Friend WithEvents ListMarquage As ComboBox
+    Friend WithEvents ListMauvaisPied As ComboBox
+    Friend WithEvents ListPasse As ComboBox
+    Friend WithEvents ListPenalty As ComboBox
+    Friend WithEvents ListTacle As ComboBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ListTirLointain As ComboBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents LabelPlacement As Label
+    Friend WithEvents LabelSangFroid As Label
+    Friend WithEvents LabelVision As Label
+    Friend WithEvents LabelDetente As Label
+    Friend WithEvents LabelEndurance As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents ListPlacement As ComboBox
+    Friend WithEvents ListSangFroid As ComboBox
+    Friend WithEvents ListVision As ComboBox
+    Friend WithEvents ListAcceleration As ComboBox
+    Friend WithEvents ListDetente As ComboBox
+    Friend WithEvents ListEndurance As ComboBox
+    Friend WithEvents ListEquilibre As ComboBox
+    Friend WithEvents LabelAppel As TextBox
+    Friend WithEvents ListAppel As ComboBox
+    Friend WithEvents LabelAcceleration As TextBox
+    Friend WithEvents LabelEquilibre As TextBox
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Amateur As RadioButton
+    Friend WithEvents Professionnel As RadioButton
+    Friend WithEvents International As RadioButton
+    Friend WithEvents Label24 As Label
+    Friend WithEvents ButtonLancerDé As Button
+    Friend WithEvents LinkLabel1 As LinkLabel
+    Friend WithEvents ResultDé As TextBox
+    Friend WithEvents LabelTitreActions As Label
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents CheckBoxCoupFranc As CheckBox
+    Friend WithEvents CheckBoxDribble As CheckBox
+    Friend WithEvents CheckBoxFinition As CheckBox
+    Friend WithEvents CheckBoxTete As CheckBox
+    Friend WithEvents CheckBoxMarquage As CheckBox
+    Friend WithEvents CheckBoxMauvaisPied As CheckBox
+    Friend WithEvents CheckBoxPasse As CheckBox
+    Friend WithEvents CheckBoxPenalty As CheckBox
+    Friend WithEvents CheckBoxTacle As CheckBox
+End Class
+End Namespace
