@@ -548,5 +548,61 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Same add-on-tick and subtract-on-untick rule as Centre, applied to Acceleration.
+    ''' </summary>
+    Private Sub CheckBoxAcceleration_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxAcceleration.CheckedChanged
+        If CheckBoxAcceleration.Checked = True Then
+            Etape1 += Acceleration
+            TextBoxEtape1.Text = Etape1
+        End If
+        If CheckBoxAcceleration.Checked = False Then
+            Etape1 -= Acceleration
+            TextBoxEtape1.Text = Etape1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same add-on-tick and subtract-on-untick rule as Centre, applied to Detente.
+    ''' </summary>
+    Private Sub CheckBoxDetente_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxDetente.CheckedChanged
+        If CheckBoxDetente.Checked = True Then
+            Etape1 += Detente
+            TextBoxEtape1.Text = Etape1
+        End If
+        If CheckBoxDetente.Checked = False Then
+            Etape1 -= Detente
+            TextBoxEtape1.Text = Etape1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same add-on-tick and subtract-on-untick rule as Centre, applied to Endurance.
+    ''' </summary>
+    Private Sub CheckBoxEndurance_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxEndurance.CheckedChanged
+        If CheckBoxEndurance.Checked = True Then
+            Etape1 += Endurance
+            TextBoxEtape1.Text = Etape1
+        End If
+        If CheckBoxEndurance.Checked = False Then
+            Etape1 -= Endurance
+            TextBoxEtape1.Text = Etape1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same add-on-tick and subtract-on-untick rule as Centre, applied to Equilibre.
+    ''' </summary>
+    Private Sub CheckBoxEquilibre_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxEquilibre.CheckedChanged
+        If CheckBoxEquilibre.Checked = True Then
+            Etape1 += Equilibre
+            TextBoxEtape1.Text = Etape1
+        End If
+        If CheckBoxEquilibre.Checked = False Then
+            Etape1 -= Equilibre
+            TextBoxEtape1.Text = Etape1
+        End If
+    End Sub
+
 End Class
 End Namespace
