@@ -1,0 +1,116 @@
+Namespace Football_Game
+Partial Public Class Form1
+    Inherits Form
+
+    ''' <summary>
+    ''' Adds one point to the step 1 total.
+    ''' </summary>
+    Private Sub ButtonBonus_Click(sender As Object, e As EventArgs) Handles ButtonBonus.Click
+        Etape1 += 1
+        TextBoxEtape1.Text = Etape1
+    End Sub
+
+    ''' <summary>
+    ''' Takes one point from the step 1 total.
+    ''' </summary>
+    Private Sub ButtonMalusMoinsUn_Click(sender As Object, e As EventArgs) Handles ButtonMalusMoinsUn.Click
+        Etape1 -= 1
+        TextBoxEtape1.Text = Etape1
+    End Sub
+
+    ''' <summary>
+    ''' Doubles the step 1 total.
+    ''' </summary>
+    Private Sub ButtonFois2_Click(sender As Object, e As EventArgs) Handles ButtonFois2.Click
+        Etape1 *= 2
+        TextBoxEtape1.Text = Etape1
+    End Sub
+
+    ''' <summary>
+    ''' Unticks the twenty skills and puts the step 1 total back to 0, whatever Bonus, Malus or x2
+    ''' added to it.
+    ''' </summary>
+    Private Sub ButtonResetEtape1_Click(sender As Object, e As EventArgs) Handles ButtonResetEtape1.Click
+        CheckBoxCentre.Checked = False
+        CheckBoxControle.Checked = False
+        CheckBoxCoupFranc.Checked = False
+        CheckBoxDribble.Checked = False
+        CheckBoxFinition.Checked = False
+        CheckBoxTete.Checked = False
+        CheckBoxMarquage.Checked = False
+        CheckBoxMauvaisPied.Checked = False
+        CheckBoxPasse.Checked = False
+        CheckBoxPenalty.Checked = False
+        CheckBoxTacle.Checked = False
+        CheckBoxTirLointain.Checked = False
+        CheckBoxAppel.Checked = False
+        CheckBoxPlacement.Checked = False
+        CheckBoxSangFroid.Checked = False
+        CheckBoxVision.Checked = False
+        CheckBoxAcceleration.Checked = False
+        CheckBoxDetente.Checked = False
+        CheckBoxEndurance.Checked = False
+        CheckBoxEquilibre.Checked = False
+        Etape1 = 0
+        TextBoxEtape1.Text = Etape1
+    End Sub
+
+    ''' <summary>
+    ''' Step 2: the step 1 total less the opponent's value (0 when there is no duel) is the most
+    ''' the die may show for the action to succeed.
+    ''' </summary>
+    Private Sub ButtonValidActions_Click(sender As Object, e As EventArgs) Handles ButtonValidActions.Click
+        VarResultActions = Etape1 - NumericEtape2.Value
+        ResultActions.Text = VarResultActions
+    End Sub
+
+    ''' <summary>
+    ''' Step 3: one ten-sided die, as ButtonLancerDé rolls it, succeeds when it shows at most the
+    ''' step 2 result.
+    ''' </summary>
+    Private Sub ButtonDéActions_Click(sender As Object, e As EventArgs) Handles ButtonDéActions.Click
+        Dim roll As New Random
+        Dim randomNumberHere As Integer = roll.Next(1, 11)
+        ResultDéActions.Text = randomNumberHere
+        If randomNumberHere <= VarResultActions Then
+            Verdict.Text = "Réussite"
+        Else
+            Verdict.Text = "Échec"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Two dice, drawn from one Random so that they do not share a seed, succeed when their sum is
+    ''' at most the step 2 result.
+    ''' </summary>
+    Private Sub ButtonDéDoubleActions_Click(sender As Object, e As EventArgs) Handles ButtonDéDoubleActions.Click
+        Dim roll As New Random
+        Dim firstRoll As Integer = roll.Next(1, 11)
+        Dim secondRoll As Integer = roll.Next(1, 11)
+        ResultDéDoubleActions1.Text = firstRoll
+        ResultDéDoubleActions2.Text = secondRoll
+        If firstRoll + secondRoll <= VarResultActions Then
+            VerdictDoubleDé.Text = "Réussite"
+        Else
+            VerdictDoubleDé.Text = "Échec"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clears steps 1 to 3 for the next action. The skill values, the malus boxes and the general
+    ''' die stay as they are.
+    ''' </summary>
+    Private Sub ButtonNewAction_Click(sender As Object, e As EventArgs) Handles ButtonNewAction.Click
+        ButtonResetEtape1_Click(sender, e)
+        NumericEtape2.Value = 0
+        VarResultActions = 0
+        ResultActions.Text = ""
+        ResultDéActions.Text = ""
+        ResultDéDoubleActions1.Text = ""
+        ResultDéDoubleActions2.Text = ""
+        Verdict.Text = ""
+        VerdictDoubleDé.Text = ""
+    End Sub
+
+End Class
+End Namespace
