@@ -112,5 +112,66 @@ Partial Public Class Form1
         VerdictDoubleDé.Text = ""
     End Sub
 
+    ''' <summary>
+    ''' The mental malus takes one point from each mental skill copy while it is ticked. A skill
+    ''' ticked in step 1 adds the value it has at the time of the tick.
+    ''' </summary>
+    Private Sub CheckBoxMalusMental_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMalusMental.CheckedChanged
+        If CheckBoxMalusMental.Checked = True Then
+            Appel -= 1
+            Placement -= 1
+            SangFroid -= 1
+            Vision -= 1
+        End If
+        If CheckBoxMalusMental.Checked = False Then
+            Appel += 1
+            Placement += 1
+            SangFroid += 1
+            Vision += 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The physical malus spares Endurance, which loses its point only through the passage 121
+    ''' question that it shows while it is ticked.
+    ''' </summary>
+    Private Sub CheckBoxMalusPhysique_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMalusPhysique.CheckedChanged
+        If CheckBoxMalusPhysique.Checked = True Then
+            Acceleration -= 1
+            Detente -= 1
+            Equilibre -= 1
+            LabelPassage121.Visible = True
+            CheckBoxPassage121.Visible = True
+        End If
+        If CheckBoxMalusPhysique.Checked = False Then
+            Acceleration += 1
+            Detente += 1
+            Equilibre += 1
+            CheckBoxPassage121.Checked = False
+            LabelPassage121.Visible = False
+            CheckBoxPassage121.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ticked when the player sped up at passage 121: Endurance loses one point.
+    ''' </summary>
+    Private Sub CheckBoxPassage121_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxPassage121.CheckedChanged
+        If CheckBoxPassage121.Checked = True Then
+            Endurance -= 1
+        End If
+        If CheckBoxPassage121.Checked = False Then
+            Endurance += 1
+        End If
+    End Sub
+
+    Private Sub NouvellePartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePartieToolStripMenuItem.Click
+        Application.Restart()
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
+        Close()
+    End Sub
+
 End Class
 End Namespace
