@@ -165,10 +165,16 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Starts a new game on a fresh window, with the lists open again and the action area hidden.
+    ''' </summary>
     Private Sub NouvellePartieToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvellePartieToolStripMenuItem.Click
         Application.Restart()
     End Sub
 
+    ''' <summary>
+    ''' Closing the main window ends the program.
+    ''' </summary>
     Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
         Close()
     End Sub
