@@ -104,7 +104,9 @@ Partial Public Class Form1
                 LabelNotAdverse.Visible = True
                 ' Locking the lists and difficulty buttons freezes the skill values copied above,
                 ' which the action checkboxes add and subtract later. If a list stayed editable,
-                ' an untick could subtract a different value than the tick added.
+                ' an untick could subtract a different value than the tick added. Valider is
+                ' locked too, since a second click would copy the lists again over the malus
+                ' points taken from the copies.
                 ListCentre.Enabled = False
                 ListControle.Enabled = False
                 ListCoupFranc.Enabled = False
@@ -128,6 +130,7 @@ Partial Public Class Form1
                 Amateur.Enabled = False
                 Professionnel.Enabled = False
                 International.Enabled = False
+                ButtonValid.Enabled = False
             ElseIf total <= 110 Then
                 message = "Le total de vos skills doit être supérieur à 110, actuellement il est de " & total
             Else
@@ -214,6 +217,7 @@ Partial Public Class Form1
                 Amateur.Enabled = False
                 Professionnel.Enabled = False
                 International.Enabled = False
+                ButtonValid.Enabled = False
             ElseIf total <= 90 Then
                 message = "Le total de vos skills doit être supérieur à 90, actuellement il est de " & total
             Else
@@ -298,6 +302,7 @@ Partial Public Class Form1
                 Amateur.Enabled = False
                 Professionnel.Enabled = False
                 International.Enabled = False
+                ButtonValid.Enabled = False
             Else
                 message = "Le total de vos skills ne doit pas excéder 90, actuellement il est de " & total
             End If

@@ -18,6 +18,7 @@ Public Class FeuilleTests
             Assert.Equal(ouvert, f.Controls("CheckBoxCentre").Visible)
             Assert.Equal(Not ouvert, f.Controls("ListCentre").Enabled)
             Assert.Equal(Not ouvert, f.Controls("Amateur").Enabled)
+            Assert.Equal(Not ouvert, f.Controls("ButtonValid").Enabled)
         End Using
     End Sub
 

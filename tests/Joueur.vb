@@ -6,7 +6,7 @@ Friend Module Joueur
     ''' <summary>
     ''' Shows a new Form1, puts every skill list at the value chaque except the pairs given in
     ''' autres (list name without "List", value), checks the mode when one is named and clicks
-    ''' Valider. A timer started before the click closes the message box that Valider opens.
+    ''' Valider.
     ''' </summary>
     Function Valider(mode As String, chaque As Integer, ParamArray autres() As Object) As Form1
         Dim f As New Form1
@@ -18,6 +18,14 @@ Friend Module Joueur
             CType(f.Controls("List" & autres(i)), ComboBox).SelectedIndex = autres(i + 1) - 1
         Next
         If mode <> "" Then CType(f.Controls(mode), RadioButton).Checked = True
+        CliquerValider(f)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Clicks Valider. A timer started before the click closes the message box that it opens.
+    ''' </summary>
+    Sub CliquerValider(f As Form1)
         Dim fermeture As New Timer With {.Interval = 100}
         AddHandler fermeture.Tick,
             Sub()
@@ -32,8 +40,7 @@ Friend Module Joueur
         fermeture.Start()
         Cliquer(f, "ButtonValid")
         fermeture.Dispose()
-        Return f
-    End Function
+    End Sub
 
     Sub Cocher(f As Form1, nom As String, Optional coche As Boolean = True)
         CType(f.Controls(nom), CheckBox).Checked = coche

@@ -8,6 +8,8 @@ Public Class MalusTests
         Using f = Valider("Amateur", 6, "Appel", 9, "Placement", 7, "SangFroid", 3, "Vision", 8)
             Dim mentales = {"CheckBoxAppel", "CheckBoxPlacement", "CheckBoxSangFroid", "CheckBoxVision", "CheckBoxCentre"}
             Cocher(f, "CheckBoxMalusMental")
+            ' A second Valider, now locked, does not copy the lists back over the malus.
+            CliquerValider(f)
             For Each nom In mentales
                 Cocher(f, nom)
             Next
