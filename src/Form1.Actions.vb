@@ -69,10 +69,10 @@ Partial Public Class Form1
     ''' step 2 result.
     ''' </summary>
     Private Sub ButtonDéActions_Click(sender As Object, e As EventArgs) Handles ButtonDéActions.Click
-        Dim roll As New Random
-        Dim randomNumberHere As Integer = roll.Next(1, 11)
-        ResultDéActions.Text = randomNumberHere
-        If randomNumberHere <= VarResultActions Then
+        Dim dice As New Random
+        Dim roll As Integer = dice.Next(1, 11)
+        ResultDéActions.Text = roll
+        If roll <= VarResultActions Then
             Verdict.Text = "Réussite"
         Else
             Verdict.Text = "Échec"
@@ -84,9 +84,9 @@ Partial Public Class Form1
     ''' at most the step 2 result.
     ''' </summary>
     Private Sub ButtonDéDoubleActions_Click(sender As Object, e As EventArgs) Handles ButtonDéDoubleActions.Click
-        Dim roll As New Random
-        Dim firstRoll As Integer = roll.Next(1, 11)
-        Dim secondRoll As Integer = roll.Next(1, 11)
+        Dim dice As New Random
+        Dim firstRoll As Integer = dice.Next(1, 11)
+        Dim secondRoll As Integer = dice.Next(1, 11)
         ResultDéDoubleActions1.Text = firstRoll
         ResultDéDoubleActions2.Text = secondRoll
         If firstRoll + secondRoll <= VarResultActions Then

@@ -318,10 +318,9 @@ Partial Public Class Form1
     ''' labels.
     ''' </summary>
     Private Sub ButtonLancerDé_Click(sender As Object, e As EventArgs) Handles ButtonLancerDé.Click
-        Dim roll As New Random
+        Dim dice As New Random
         ' The upper bound of Next is exclusive, so the roll runs from 1 to 10 inclusive.
-        Dim randomNumberHere As Integer = roll.Next(1, 11)
-        ResultDé.Text = randomNumberHere
+        ResultDé.Text = dice.Next(1, 11)
     End Sub
 
     ''' <summary>
