@@ -11,7 +11,7 @@ Partial Public Class Form1
     'Mentions
     Dim message As String '//////////////////REPONSE
 
-    'Caracs√©ries
+    'Caractéristiques
     Dim Centre As Integer      ''''''Variables pour
     ''' <summary>
     ''' Class-level Dim fields are Private and start at 0, so an attribute that was never assigned
@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim Controle As Integer    ''''''stocker les
     Dim CoupFranc As Integer   ''''''valeurs des
-    Dim Dribble As Integer     ''''''caract√©ristiques
+    Dim Dribble As Integer     ''''''caractéristiques
     Dim Finition As Integer
     Dim Tete As Integer
     Dim Marquage As Integer
